@@ -2,131 +2,19 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits Global.passwords_shared_addpassword
 
-    '''<summary>
-    '''GenericField5Radio control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField5Radio As Global.System.Web.UI.WebControls.RadioButtonList
 
-    '''<summary>
-    '''GenericField5RadioDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField5RadioDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField5DateDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField5DateDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField5Div control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField5Div As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField6Label control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6Label As Global.System.Web.UI.WebControls.Label
 
-    '''<summary>
-    '''GenericField6_Required control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6_Required As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField6 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6 As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField6TextDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6TextDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField6FreeText control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6FreeText As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField6FreeTextDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6FreeTextDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField6Password control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6Password As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''CopyClipboard8 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents CopyClipboard8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField6VisibilityButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6VisibilityButton As Global.System.Web.UI.WebControls.ImageButton
 
-    '''<summary>
-    '''GenericField6GeneratePasswordButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField6GeneratePasswordButton As Global.System.Web.UI.WebControls.ImageButton
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlGenericField5Radio() As Global.System.Web.UI.WebControls.RadioButtonList

@@ -15,7 +15,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
         ctrl.RepeatLayout = Global.System.Web.UI.WebControls.RepeatLayout.Flow
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(410.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 115890, 177, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 115890, 177, False)
         Return ctrl
     End Function
 
@@ -23,7 +23,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control481() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116067, 30, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116067, 30, True)
         Return ctrl
     End Function
 
@@ -47,7 +47,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         __ctrl = Me.__BuildControl__control481()
         __parser.AddParsedSubObject(__ctrl)
 
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 115809, 294, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 115809, 294, False)
         Return ctrl
     End Function
 
@@ -55,7 +55,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control482() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Date Picker Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116103, 88, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116103, 88, True)
         Return ctrl
     End Function
 
@@ -63,7 +63,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control483() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116259, 34, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116259, 34, True)
         Return ctrl
     End Function
 
@@ -83,7 +83,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(440.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Skin = "Metro"
         __BuildControl__control484(ctrl.DateInput)
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116293, 286, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116293, 286, False)
         Return ctrl
     End Function
 
@@ -91,7 +91,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control485() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116579, 30, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116579, 30, True)
         Return ctrl
     End Function
 
@@ -116,7 +116,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         __ctrl = Me.__BuildControl__control485()
         __parser.AddParsedSubObject(__ctrl)
 
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116191, 424, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116191, 424, False)
         Return ctrl
     End Function
 
@@ -124,7 +124,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control486() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116615, 98, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116615, 98, True)
         Return ctrl
     End Function
 
@@ -188,7 +188,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         __ctrl = Me.__BuildControl__control486()
         __parser.AddParsedSubObject(__ctrl)
 
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 111619, 5100, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 111619, 5100, False)
         Return ctrl
     End Function
 
@@ -196,7 +196,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control487() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116719, 16, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116719, 16, True)
         Return ctrl
     End Function
 
@@ -204,7 +204,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control488() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" width=""645px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <td style=""vertical-align: top; width: 140px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <div style=""width: 140px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 116807, 272, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 116807, 272, True)
         Return ctrl
     End Function
 
@@ -216,7 +216,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "GenericField10Label"
         ctrl.Text = "Generic Field 10"
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117079, 87, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117079, 87, False)
         Return ctrl
     End Function
 
@@ -224,7 +224,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control489() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl("*")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117238, 1, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117238, 1, True)
         Return ctrl
     End Function
 
@@ -243,7 +243,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         __ctrl = Me.__BuildControl__control489()
         __parser.AddParsedSubObject(__ctrl)
 
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117166, 80, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117166, 80, False)
         Return ctrl
     End Function
 
@@ -251,7 +251,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control490() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl("</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <td style=""vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Text Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117246, 175, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117246, 175, True)
         Return ctrl
     End Function
 
@@ -259,7 +259,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control491() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117468, 34, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117468, 34, True)
         Return ctrl
     End Function
 
@@ -271,7 +271,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "GenericField10"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(410.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117502, 76, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117502, 76, False)
         Return ctrl
     End Function
 
@@ -279,7 +279,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control492() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117578, 30, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117578, 30, True)
         Return ctrl
     End Function
 
@@ -303,7 +303,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         __ctrl = Me.__BuildControl__control492()
         __parser.AddParsedSubObject(__ctrl)
 
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117421, 193, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117421, 193, False)
         Return ctrl
     End Function
 
@@ -311,7 +311,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control493() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Free Text Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117614, 86, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117614, 86, True)
         Return ctrl
     End Function
 
@@ -319,7 +319,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control494() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117751, 34, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117751, 34, True)
         Return ctrl
     End Function
 
@@ -334,7 +334,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.Height = New Global.System.Web.UI.WebControls.Unit(75.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.MultiLine
         ctrl.Rows = 5
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117785, 128, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117785, 128, False)
         Return ctrl
     End Function
 
@@ -342,7 +342,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control495() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117913, 30, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117913, 30, True)
         Return ctrl
     End Function
 
@@ -366,7 +366,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         __ctrl = Me.__BuildControl__control495()
         __parser.AddParsedSubObject(__ctrl)
 
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117700, 249, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117700, 249, False)
         Return ctrl
     End Function
 
@@ -374,7 +374,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control496() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Password Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 117949, 85, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 117949, 85, True)
         Return ctrl
     End Function
 
@@ -382,7 +382,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control497() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 290px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 118085, 240, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 118085, 240, True)
         Return ctrl
     End Function
 
@@ -398,7 +398,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.CssClass = "floatLeft"
         ctrl.AutoCompleteType = Global.System.Web.UI.WebControls.AutoCompleteType.Disabled
         ctrl.Attributes("autocomplete") = "off"
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 118325, 172, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 118325, 172, False)
         Return ctrl
     End Function
 
@@ -406,7 +406,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control498() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 118497, 372, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 118497, 372, True)
         Return ctrl
     End Function
 
@@ -422,7 +422,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.Attributes("clipValue") = ""
         ctrl.Attributes("commandargument") = "GenericField10Password" & Global.Microsoft.VisualBasic.ChrW(191) & "Filler_So_Split_Works_In_Clipboard.min.js"
         ctrl.Attributes("style") = "margin-left: 4px; margin-top: 2px;"
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 118869, 246, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 118869, 246, False)
         Return ctrl
     End Function
 
@@ -430,7 +430,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control499() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 119115, 188, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 119115, 188, True)
         Return ctrl
     End Function
 
@@ -446,7 +446,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.TabIndex = CType(101, Short)
         ctrl.CausesValidation = False
         ctrl.Attributes("Style") = "margin-top: 2px; margin-left: 4px;"
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 119303, 230, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 119303, 230, False)
         Return ctrl
     End Function
 
@@ -454,7 +454,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control500() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 119533, 140, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 119533, 140, True)
         Return ctrl
     End Function
 
@@ -470,7 +470,7 @@ Partial Public Class passwords_shared_addpassword_aspx
         ctrl.TabIndex = CType(101, Short)
         ctrl.CausesValidation = False
         ctrl.Attributes("Style") = "margin-left: 5px;"
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 119673, 226, False)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 119673, 226, False)
         Return ctrl
     End Function
 
@@ -478,7 +478,7 @@ Partial Public Class passwords_shared_addpassword_aspx
     Private Function __BuildControl__control501() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
-        MyBase.__PageInspector_SetTraceData(ctrl, Nothing, 119899, 282, True)
+        Me.__PageInspector_SetTraceData(ctrl, Nothing, 119899, 282, True)
         Return ctrl
     End Function
 

@@ -6,14 +6,6 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits Global.passwords_shared_addpassword
 
-    '''<summary>
-    '''Timer1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Timer1 As Global.System.Web.UI.Timer
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control10() As Global.System.Web.UI.LiteralControl

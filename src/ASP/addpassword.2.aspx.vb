@@ -9,27 +9,16 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits Global.passwords_shared_addpassword
 
-    Protected WithEvents TreePath As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents Title_Field As Global.System.Web.UI.WebControls.TextBox
 
-    Protected WithEvents TitleDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    Protected WithEvents Label5 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents PasswordResetEnabled As Global.System.Web.UI.WebControls.CheckBox
 
-    Protected WithEvents HeartbeatEnabled As Global.System.Web.UI.WebControls.CheckBox
 
-    Protected WithEvents PasswordResetDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    Protected WithEvents Label14 As Global.System.Web.UI.WebControls.Label
 
-    Protected WithEvents AccountType_Required As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    Protected WithEvents NodeImage As Global.System.Web.UI.WebControls.Image
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control204() As LiteralControl

@@ -19,22 +19,6 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits passwords_shared_addpassword
 
-    ''' <summary>
-    ''' The controls are declared WithEvents so handlers in the page class can attach to them with
-    ''' Handles clauses.
-    ''' </summary>
-    Protected WithEvents GenericField3Password As TextBox
-    Protected WithEvents CopyClipboard5 As HtmlGenericControl
-    Protected WithEvents GenericField3VisibilityButton As ImageButton
-    Protected WithEvents GenericField3GeneratePasswordButton As ImageButton
-    Protected WithEvents GenericField3PasswordDiv As HtmlGenericControl
-    Protected WithEvents GenericField3SelectDiv As HtmlGenericControl
-    Protected WithEvents GenericField3Radio As RadioButtonList
-    Protected WithEvents GenericField3RadioDiv As HtmlGenericControl
-    Protected WithEvents GenericField3DateDiv As HtmlGenericControl
-    Protected WithEvents GenericField3Div As HtmlGenericControl
-    Protected WithEvents GenericField4Label As Label
-    Protected WithEvents GenericField4_Required As HtmlGenericControl
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control315() As LiteralControl

@@ -6,120 +6,28 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits Global.passwords_shared_addpassword
 
-    '''<summary>
-    '''PG_PrefixAppendWords control.
-    '''</summary>
-    Protected WithEvents PG_PrefixAppendWords As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''PG_SeparateWordsWith control.
-    '''</summary>
-    Protected WithEvents PG_SeparateWordsWith As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''PG_ExcludeChars control.
-    '''</summary>
-    Protected WithEvents PG_ExcludeChars As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''PG_GeneratePattern control.
-    '''</summary>
-    Protected WithEvents PG_GeneratePattern As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''PG_Pattern control.
-    '''</summary>
-    Protected WithEvents PG_Pattern As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''BadPasswords control.
-    '''</summary>
-    Protected WithEvents BadPasswords As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''BadPasswordFound control.
-    '''</summary>
-    Protected WithEvents BadPasswordFound As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''PasswordVisible control.
-    '''</summary>
-    Protected WithEvents PasswordVisible As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''UserNameVisible control.
-    '''</summary>
-    Protected WithEvents UserNameVisible As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''PasswordStrengthVisible control.
-    '''</summary>
-    Protected WithEvents PasswordStrengthVisible As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField1_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField1_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField2_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField2_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField3_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField3_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField4_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField4_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField5_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField5_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField6_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField6_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField7_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField7_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField8_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField8_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField9_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField9_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField10_Visible control.
-    '''</summary>
-    Protected WithEvents GenericField10_Visible As Global.System.Web.UI.WebControls.CheckBox
 
-    '''<summary>
-    '''GenericField1FieldType control.
-    '''</summary>
-    Protected WithEvents GenericField1FieldType As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField2FieldType control.
-    '''</summary>
-    Protected WithEvents GenericField2FieldType As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField3FieldType control.
-    '''</summary>
-    Protected WithEvents GenericField3FieldType As Global.System.Web.UI.WebControls.TextBox
 
     <Global.System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlPG_PrefixAppendWords() As Global.System.Web.UI.WebControls.TextBox

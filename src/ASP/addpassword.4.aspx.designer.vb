@@ -6,10 +6,6 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits Global.passwords_shared_addpassword
 
-    '''<summary>
-    '''Image2 control.
-    '''</summary>
-    Protected WithEvents Image2 As Global.System.Web.UI.WebControls.Image
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control146(ByVal __ctrl As Global.Telerik.Web.UI.AjaxUpdatedControlsCollection)

@@ -10,140 +10,20 @@ Namespace ASP
 Partial Public Class passwords_shared_addpassword_aspx
     Inherits Global.passwords_shared_addpassword
 
-    '''<summary>
-    '''Description_Required control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Description_Required As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''Description control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Description As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''DescriptionDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents DescriptionDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField1Label control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1Label As Global.System.Web.UI.WebControls.Label
 
-    '''<summary>
-    '''GenericField1_Required control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1_Required As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField1 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1 As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField1TextDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1TextDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField1FreeText control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1FreeText As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''GenericField1FreeTextDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1FreeTextDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField1Password control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1Password As Global.System.Web.UI.WebControls.TextBox
 
-    '''<summary>
-    '''CopyClipboard3 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents CopyClipboard3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField1VisibilityButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1VisibilityButton As Global.System.Web.UI.WebControls.ImageButton
 
-    '''<summary>
-    '''GenericField1GeneratePasswordButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1GeneratePasswordButton As Global.System.Web.UI.WebControls.ImageButton
 
-    '''<summary>
-    '''GenericField1PasswordDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1PasswordDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    '''<summary>
-    '''GenericField1SelectDiv control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GenericField1SelectDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     <DebuggerNonUserCode>
     Private Function __BuildControlDescription_Required() As HtmlGenericControl
