@@ -153,6 +153,7 @@ Namespace Telerik.Web.UI
     Public Delegate Sub RadComboBoxSelectedIndexChangedEventHandler(sender As Object, e As RadComboBoxSelectedIndexChangedEventArgs)
 
     ''' <summary>A drop-down list: renders a select and posts the chosen item's value back.</summary>
+    <ValidationProperty("SelectedValue")>
     Public Class RadComboBox
         Inherits RadDataBoundControl
         Implements IPostBackDataHandler
@@ -308,6 +309,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>A date picker: a text box holding the date in its culture's short format.</summary>
+    <ValidationProperty("SelectedDate")>
     Public Class RadDatePicker
         Inherits WebControl
         Implements IPostBackDataHandler
@@ -480,6 +482,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>An HTML editor reduced to a text area: Content round-trips as HTML text.</summary>
+    <ValidationProperty("Content")>
     Public Class RadEditor
         Inherits WebControl
         Implements IPostBackDataHandler
@@ -671,8 +674,10 @@ Namespace Telerik.Web.UI
 
     ''' <summary>Holds the AJAX settings (unused with full postbacks) and shows alerts.</summary>
     Public Class RadAjaxManager
-        Inherits Control
+        Inherits WebControl
         Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection()
+        Protected Overrides Sub Render(writer As HtmlTextWriter)
+        End Sub
         Private _alerts As Integer
         ''' <summary>Shows the text to the user when the response loads.</summary>
         Public Sub Alert(text As String)
