@@ -271,13 +271,9 @@ Namespace Telerik.Web.UI
             Dim selected = SelectedIndex
             For i = 0 To Items.Count - 1
                 Dim item = Items(i)
-                writer.AddAttribute(HtmlTextWriterAttribute.Value, item.Value)
-                If i = selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
-                If Not item.Enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
-                If item.ToolTip <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Title, item.ToolTip)
-                writer.RenderBeginTag(HtmlTextWriterTag.Option)
-                writer.WriteEncodedText(item.Text)
-                writer.RenderEndTag()
+                writer.Write("<option value=""" & HttpUtility.HtmlAttributeEncode(item.Value) & """" & If(i = selected, " selected=""selected""", "") &
+                             If(item.Enabled, "", " disabled=""disabled""") & If(item.ToolTip <> "", " title=""" & HttpUtility.HtmlAttributeEncode(item.ToolTip) & """", "") &
+                             ">" & HttpUtility.HtmlEncode(item.Text) & "</option>")
             Next
         End Sub
 
