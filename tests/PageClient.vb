@@ -12,7 +12,7 @@ Imports System.Web
 Public Class PageClient
     Public Const Site As String = "http://127.0.0.1:8080"
     Public Const ConnectionString As String = "Server=127.0.0.1,14330;Database=app;User ID=app;Password=app;Pooling=false"
-    Private ReadOnly Client As New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = False})
+    Private Client As New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = False})
     Public Html As String
     Public Location As String
 
@@ -20,6 +20,13 @@ Public Class PageClient
         Dim page As New PageClient
         page.Go("/passwords/shared/addpassword.aspx?PasswordListID=" & passwordListID)
         Return page
+    End Function
+
+    ''' <summary>Another window of the same browser (same session).</summary>
+    Public Function OpenWindow(ByVal path As String) As PageClient
+        Dim window As New PageClient With {.Client = Client}
+        window.Go(path)
+        Return window
     End Function
 
     Public Function Go(ByVal path As String) As String
@@ -70,9 +77,11 @@ Public Class PageClient
         For i = 0 To changes.Length - 2 Step 2
             If changes(i + 1) Is Nothing Then form.Remove(changes(i)) Else form(changes(i)) = CStr(changes(i + 1))
         Next
-        If clicked IsNot Nothing Then
+        If clicked IsNot Nothing AndAlso Html.Contains("type=""image"" name=""" & clicked & """") Then
             form(clicked & ".x") = "5"
             form(clicked & ".y") = "5"
+        ElseIf clicked IsNot Nothing Then
+            form(clicked) = ""
         End If
         Dim action = Regex.Match(Html, "<form\b[^>]*action=""([^""]*)""").Groups(1).Value
         Dim url = If(action.StartsWith("/"), action, "/passwords/shared/" & action.TrimStart("."c, "/"c))

@@ -135,6 +135,18 @@ Namespace Telerik.Web.UI
 
     Public Class RadComboBoxItemCollection
         Inherits ItemList(Of RadComboBoxItem)
+        Private _kept As String
+
+        ''' <summary>A list that is cleared and filled again keeps its choice where the chosen value comes back.</summary>
+        Protected Overrides Sub ClearItems()
+            Dim chosen = Me.FirstOrDefault(Function(i) i.Selected)
+            _kept = If(chosen Is Nothing, Nothing, chosen.Value)
+            MyBase.ClearItems()
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As RadComboBoxItem)
+            MyBase.InsertItem(index, item)
+            If _kept IsNot Nothing AndAlso item.Value = _kept AndAlso Not Me.Any(Function(i) i.Selected) Then item.Selected = True
+        End Sub
         Public Function FindItemByText(text As String) As RadComboBoxItem
             Return Me.FirstOrDefault(Function(i) i.Text = text)
         End Function
@@ -466,7 +478,15 @@ Namespace Telerik.Web.UI
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(HtmlTextWriterAttribute.Value, String.Join("; ", Entries.Select(Function(x) x.Text)))
+            writer.AddAttribute("list", ClientID & "_list")
             MyBase.AddAttributesToRender(writer)
+        End Sub
+        ''' <summary>The lookup list: the data source's texts, offered by the browser as the user types.</summary>
+        Public Overrides Sub RenderEndTag(writer As HtmlTextWriter)
+            MyBase.RenderEndTag(writer)
+            Dim texts As IEnumerable(Of String) = If(TryCast(DataSource, IEnumerable(Of String)), New String() {})
+            If TypeOf DataSource Is DataTable Then texts = CType(DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r(DataTextField).ToString())
+            writer.Write("<datalist id=""" & ClientID & "_list"">" & String.Concat(texts.Select(Function(t) "<option value=""" & HttpUtility.HtmlAttributeEncode(t) & """></option>")) & "</datalist>")
         End Sub
     End Class
 
