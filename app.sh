@@ -43,11 +43,11 @@ stop() {
     pkill -f "fastcgi-mono-server4.exe /applications=/:$SITE" 2>/dev/null || true
 }
 
-test() {
+run_tests() {
     build
     start
     trap stop EXIT
-    mono "$(ls -d ~/.nuget/packages/xunit.runner.console/*/tools/net48 | tail -1)/xunit.console.exe" "$ROOT/tests/bin/Release/net48/Tests.dll" -noshadow | tee "$RUN/tests.log"
+    mono "$(ls -d ~/.nuget/packages/xunit.runner.console/*/tools/net48 | tail -1)/xunit.console.exe" "$ROOT/tests/bin/Release/net48/Tests.dll" -noshadow | tee "$RUN/tests.log" || true
     python3 - "$RUN/tests.log" <<'PY'
 import re, sys
 m = re.search(r'Total: (\d+), Errors: \d+, Failed: (\d+), Skipped: (\d+)', open(sys.argv[1]).read())
@@ -56,4 +56,8 @@ sys.exit(0 if m and m[2] == "0" else 1)
 PY
 }
 
-"$@"
+case "${1:-}" in
+    build|start|stop) "$1" ;;
+    test) run_tests ;;
+    *) echo "usage: $0 build|start|stop|test" >&2; exit 2 ;;
+esac
