@@ -8,7 +8,7 @@ export MONO_IOMAP=all
 
 build() {
     for p in src/App.vbproj stubs/SqlServer/SqlServer.vbproj stubs/Heartbeat/Heartbeat.vbproj tests/Tests.vbproj; do
-        [ -f "$ROOT/$p" ] && dotnet build "$ROOT/$p" -c Release -nologo -v q
+        if [ -f "$ROOT/$p" ]; then dotnet build "$ROOT/$p" -c Release -nologo -v q; fi
     done
     mkdir -p "$SITE/bin"
     cp "$ROOT"/src/bin/Release/net48/*.dll "$ROOT"/stubs/Heartbeat/bin/Release/net48/HeartbeatStandIn.exe "$ROOT"/stubs/Heartbeat/bin/Release/net48/accounts.txt "$SITE/bin/"

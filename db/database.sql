@@ -43,7 +43,7 @@ CREATE TABLE [PasswordGenerators] (PasswordGeneratorID INTEGER PRIMARY KEY, Gene
   PG_NumericChars BIT, PG_HigherAlphaRatio BIT, PG_AmbiguousChars BIT, PG_SpecialChars BIT, PG_SpecialCharsText NVARCHAR(100),
   PG_BracketChars BIT, PG_BracketCharsText NVARCHAR(50), PG_GeneratePattern BIT, PG_Pattern NVARCHAR(100), PG_NumberOfWords INT,
   PG_MaximumWordLength INT, PG_PrefixAppendWords NVARCHAR(20), PG_SeparateWordsWith NVARCHAR(10), PG_ExcludeChars NVARCHAR(100));
-INSERT INTO [PasswordGenerators] VALUES (1, 'Strong Random', 'Mixed case, numerals and symbols', 1, 0, 16, 20, 1, 1, 1, 1, 0, 1, '!@#$%^&*', 0, '[]{}()', 0, '', 0, 0, '', '', '');
+INSERT INTO [PasswordGenerators] VALUES (1, 'Strong Random', 'Mixed case, numerals and symbols, no vowels', 1, 0, 16, 20, 1, 1, 1, 1, 0, 1, '!@#$%^&*', 0, '[]{}()', 0, '', 0, 0, '', '', 'aeiouAEIOU');
 INSERT INTO [PasswordGenerators] VALUES (2, 'Digits Only', 'Eight numerals', 1, 0, 8, 8, 0, 0, 1, 0, 1, 0, '', 0, '', 0, '', 0, 0, '', '', '');
 INSERT INTO [PasswordGenerators] VALUES (3, 'Word Phrase', 'Three words and a few characters', 1, 1, 4, 4, 1, 0, 1, 0, 0, 0, '', 0, '', 0, '', 3, 6, 'Prefix', '-', '');
 INSERT INTO [PasswordGenerators] VALUES (4, 'Pattern', 'Upper, lower, numerals and a literal dash', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '#', 0, '', 1, 'ullnn\-s', 0, 0, '', '', '');

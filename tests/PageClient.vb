@@ -15,6 +15,7 @@ Public Class PageClient
     Private Client As New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = False})
     Public Html As String
     Public Location As String
+    Public Status As Integer
 
     Public Shared Function Open(ByVal passwordListID As Integer) As PageClient
         Dim page As New PageClient
@@ -35,6 +36,7 @@ Public Class PageClient
 
     Private Function Finish(ByVal response As HttpResponseMessage) As String
         Html = response.Content.ReadAsStringAsync().Result
+        Status = response.StatusCode
         Location = If(response.Headers.Location Is Nothing, Nothing, response.Headers.Location.ToString())
         If response.StatusCode = HttpStatusCode.InternalServerError Then Throw New Exception("Server error: " & Regex.Replace(Html, "<[^>]+>", " "))
         Return Html
