@@ -186,7 +186,6 @@ Namespace Telerik.Web.UI
         Public Property OnClientFocus As String
         Public Property OnClientItemsRequested As String
         Public Property OnClientDropDownClosing As String
-        Public Property OnClientSelectedIndexChanged As String
         Public Property Text As String = ""
         Public Property Sort As RadComboBoxSort
 
@@ -312,8 +311,6 @@ Namespace Telerik.Web.UI
     ''' <summary>The text box of a date picker.</summary>
     Public Class RadDateInput
         Inherits WebControl
-        Public Property DateFormat As String
-        Public Property DisplayDateFormat As String
     End Class
 
     ''' <summary>A date picker: a text box holding the date in its culture's short format.</summary>
@@ -542,8 +539,6 @@ Namespace Telerik.Web.UI
 
     Public Class RadTab
         Inherits ControlItem
-        Public Property PageViewID As String
-        Public Property ImageUrl As String
     End Class
     Public Class RadTabCollection
         Inherits ItemList(Of RadTab)
@@ -585,13 +580,7 @@ Namespace Telerik.Web.UI
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
             SelectedIndex = CInt(eventArgument)
             Dim multiPage = TryCast(NamingContainer.FindControl(MultiPageID), RadMultiPage)
-            If multiPage Is Nothing Then Return
-            Dim tab = Tabs(SelectedIndex)
-            If String.IsNullOrEmpty(tab.PageViewID) Then
-                multiPage.SelectedIndex = SelectedIndex
-            Else
-                multiPage.SelectedIndex = multiPage.PageViews.IndexOf(multiPage.PageViews.First(Function(v) v.ID = tab.PageViewID))
-            End If
+            If multiPage IsNot Nothing Then multiPage.SelectedIndex = SelectedIndex
         End Sub
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
@@ -622,14 +611,9 @@ Namespace Telerik.Web.UI
                 ViewState("SelectedIndex") = value
             End Set
         End Property
-        Public ReadOnly Property PageViews As List(Of RadPageView)
-            Get
-                Return Controls.OfType(Of RadPageView)().ToList()
-            End Get
-        End Property
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
-            Dim views = PageViews
+            Dim views = Controls.OfType(Of RadPageView)().ToList()
             For i = 0 To views.Count - 1
                 If i = SelectedIndex Then views(i).Style.Remove("display") Else views(i).Style("display") = "none"
             Next
@@ -668,14 +652,7 @@ Namespace Telerik.Web.UI
 
     Public Class AjaxUpdatedControl
         Public Property ControlID As String
-        Public Property LoadingPanelID As String
         Public Property UpdatePanelRenderMode As UpdatePanelRenderMode
-        Public Sub New()
-        End Sub
-        Public Sub New(controlID As String, loadingPanelID As String)
-            Me.ControlID = controlID
-            Me.LoadingPanelID = loadingPanelID
-        End Sub
     End Class
     Public Class AjaxUpdatedControlsCollection
         Inherits List(Of AjaxUpdatedControl)
