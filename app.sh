@@ -20,6 +20,7 @@ wait_port() {
 }
 
 start() {
+    build
     stop 2>/dev/null || true
     mkdir -p "$RUN/tmp"
     mono "$ROOT/stubs/SqlServer/bin/Release/net48/SqlServerStandIn.exe" 14330 "$RUN/app.db" "$ROOT/db/database.sql" > "$RUN/sqlserver.log" 2>&1 &
@@ -44,7 +45,6 @@ stop() {
 }
 
 run_tests() {
-    build
     start
     trap stop EXIT
     mono "$(ls -d ~/.nuget/packages/xunit.runner.console/*/tools/net48 | tail -1)/xunit.console.exe" "$ROOT/tests/bin/Release/net48/Tests.dll" -noshadow | tee "$RUN/tests.log" || true
