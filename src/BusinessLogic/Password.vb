@@ -67,9 +67,6 @@ Namespace Passwordstate
                 parameters.AddRange({"@" & columns(i), values(i)})
             Next
             Common.ExecuteNonQuery("INSERT INTO [Passwords] (" & String.Join(", ", columns) & ") VALUES (@" & String.Join(", @", columns) & ")", parameters.ToArray())
-            If AddAuditRecord Then
-                Common.AddDebugInfoData("Audit", "Password record '" & Title & "' added to the Password List '" & PasswordList & "'", "Information")
-            End If
         End Sub
 
         ''' <summary>The password spelt out character by character, e.g. "upper case A, number 7, hash".</summary>

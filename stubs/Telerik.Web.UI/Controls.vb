@@ -261,11 +261,6 @@ Namespace Telerik.Web.UI
             Enabled = state(1) : Width = state(2) : Text = state(3) : ToolTip = state(4)
         End Sub
 
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            Page?.RegisterRequiresPostBack(Me)
-        End Sub
-
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
                 Return HtmlTextWriterTag.Select
@@ -461,10 +456,6 @@ Namespace Telerik.Web.UI
             For Each x As String() In CType(p.Second, Object())
                 Entries.Add(New AutoCompleteBoxEntry(x(0), x(1)))
             Next
-        End Sub
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            Page?.RegisterRequiresPostBack(Me)
         End Sub
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
