@@ -47,7 +47,8 @@ stop() {
 run_tests() {
     start
     trap stop EXIT
-    mono "$(ls -d ~/.nuget/packages/xunit.runner.console/*/tools/net48 | tail -1)/xunit.console.exe" "$ROOT/tests/bin/Release/net48/Tests.dll" -noshadow | tee "$RUN/tests.log" || true
+    packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+    mono "$(ls -d "$packages"/xunit.runner.console/*/tools/net48 | tail -1)/xunit.console.exe" "$ROOT/tests/bin/Release/net48/Tests.dll" -noshadow | tee "$RUN/tests.log" || true
     python3 - "$RUN/tests.log" <<'PY'
 import re, sys
 m = re.search(r'Total: (\d+), Errors: \d+, Failed: (\d+), Skipped: (\d+)', open(sys.argv[1]).read())
