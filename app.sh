@@ -15,7 +15,7 @@ build() {
 }
 
 wait_port() {
-    for _ in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$1) 2>/dev/null && return 0; sleep 0.2; done
+    for _ in $(seq 1 300); do (echo > /dev/tcp/127.0.0.1/$1) 2>/dev/null && return 0; sleep 0.2; done
     echo "port $1 did not open" >&2; return 1
 }
 
