@@ -54,11 +54,12 @@ Namespace Passwordstate
 
             Dim characters As String = ""
             If IncludeAlphaSpecial Then
-                Dim letters As String = If(LowerCaseChars, lower, "") & If(UpperCaseChars, upper, "")
-                Dim others As String = If(NumberChars, numbers, "") & If(SpecialChars, special, "") & If(BracketChars, brackets, "")
+                Dim kinds As String() = {If(LowerCaseChars, lower, ""), If(UpperCaseChars, upper, ""), If(NumberChars, numbers, ""), If(SpecialChars, special, ""), If(BracketChars, brackets, "")}
+                Dim letters As String = kinds(0) & kinds(1)
+                Dim others As String = kinds(2) & kinds(3) & kinds(4)
                 Dim length As Integer = RandomNumber(Math.Min(MinLength, MaxLength), Math.Max(MinLength, MaxLength))
                 Dim chosen As New List(Of Char)
-                For Each kind As String In {If(LowerCaseChars, lower, ""), If(UpperCaseChars, upper, ""), If(NumberChars, numbers, ""), If(SpecialChars, special, ""), If(BracketChars, brackets, "")}
+                For Each kind As String In kinds
                     If kind <> "" AndAlso chosen.Count < length Then chosen.Add(Pick(kind))
                 Next
                 While chosen.Count < length AndAlso (letters & others) <> ""
