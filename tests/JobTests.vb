@@ -166,4 +166,14 @@ Public Class JobTests
         Assert.Contains("top.initiateClipboardClear();", page.Html)
     End Sub
 
+    <Fact>
+    Public Sub ChoosingATabShowsItsView()
+        Dim page = PageClient.Open(2)
+        For Each tab As String() In {({"1", "NotesPage"}), ({"4", "PasswordValidationTab"}), ({"0", "PasswordDetailsPage"})}
+            page.Change("RadTabStrip1", "__EVENTARGUMENT", tab(0))
+            Dim views = {"PasswordDetailsPage", "NotesPage", "SecurityPage", "PasswordResetOptionsTab", "PasswordValidationTab", "BrowserPage"}
+            Assert.Equal({tab(1)}, views.Where(Function(v) Not page.Element(v).Contains("display:none")))
+        Next
+    End Sub
+
 End Class

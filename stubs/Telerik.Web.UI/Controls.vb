@@ -602,12 +602,13 @@ Namespace Telerik.Web.UI
                 ViewState("SelectedIndex") = value
             End Set
         End Property
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
+        ''' <summary>Hides the other views while rendering, after view state is saved, so each postback starts from the markup's styles.</summary>
+        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             Dim views = Controls.OfType(Of RadPageView)().ToList()
             For i = 0 To views.Count - 1
-                If i = SelectedIndex Then views(i).Style.Remove("display") Else views(i).Style("display") = "none"
+                If i <> SelectedIndex Then views(i).Style("display") = "none"
             Next
+            MyBase.RenderContents(writer)
         End Sub
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
