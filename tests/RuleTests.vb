@@ -54,7 +54,7 @@ Public Class RuleTests
     <Fact>
     Public Sub ADirectoryAccountIsKeptToOneResetList()
         Dim alerts = Save(ResetPage("1"), "Str0ng!Enough#1", "UserName", "svc_backup", "DomainOrHost", "CORP", "PrivilegedAccounts", "1")
-        Assert.Equal("This Active Directory account was found in the Password List '\\Shared\\Directory\\Domain Accounts'. As both of these Password Lists are configured for Password Resets, you cannot have the same Active Directory account existing in more than one Password List.", alerts.Single())
+        Assert.Equal("This Active Directory account was found in the Password List '\Shared\Directory\Domain Accounts'. As both of these Password Lists are configured for Password Resets, you cannot have the same Active Directory account existing in more than one Password List.", alerts.Single())
         Assert.Empty(Save(ResetPage("1"), "Str0ng!Enough#1", "UserName", "svc_backup", "DomainOrHost", "LAB", "PrivilegedAccounts", "1"))
     End Sub
 
@@ -124,7 +124,7 @@ Public Class RuleTests
         page.Change("ImageComboBox", "ImageComboBox", "2")
         page.Change("HeartbeatEnabled", "HeartbeatEnabled", "on")
         page.Click("CheckPasswordButton", "ValidationScripts", "0", "Password", "")
-        Assert.Equal("Please select the following before a Heartbeat is performed:\n\nUsername or Password not Specified.\nNo Domain or Host Selected.\nNo Validation Script Selected.\n", page.Alerts().Single())
+        Assert.Equal("Please select the following before a Heartbeat is performed:" & vbLf & vbLf & "Username or Password not Specified." & vbLf & "No Domain or Host Selected." & vbLf & "No Validation Script Selected." & vbLf, page.Alerts().Single())
     End Sub
 
     <Fact>

@@ -6,7 +6,6 @@ Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Globalization
 Imports System.Web
-Imports System.Web.Script.Serialization
 
 Namespace Telerik.Web
     Public Class SkinRegistrar
@@ -664,10 +663,10 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub Render(writer As HtmlTextWriter)
         End Sub
         Private _alerts As Integer
-        ''' <summary>Shows the text to the user when the response loads.</summary>
+        ''' <summary>Shows the text to the user when the response loads, put into the script as its callers wrote it for a script string.</summary>
         Public Sub Alert(text As String)
             _alerts += 1
-            ScriptManager.RegisterStartupScript(Page, GetType(RadAjaxManager), "RadAjaxManagerAlert" & _alerts, "alert(" & New JavaScriptSerializer().Serialize(text) & ");", True)
+            ScriptManager.RegisterStartupScript(Page, GetType(RadAjaxManager), "RadAjaxManagerAlert" & _alerts, "alert(""" & text & """);", True)
         End Sub
     End Class
 
