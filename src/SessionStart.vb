@@ -5,7 +5,8 @@ Imports System.Web
 ''' Stands in for the product's sign-in and list opening, which this program doesn't hold: when a
 ''' session starts it loads the system settings, the user named by the SignedInUser setting, and the
 ''' password list named by the PasswordListID query value (else the first list) into the session,
-''' each column under its own name.
+''' each column under its own name; later, a request that is not a postback and names a
+''' PasswordListID loads that list in its place.
 ''' </summary>
 Public Class SessionStart
     Implements IHttpModule
@@ -16,10 +17,14 @@ Public Class SessionStart
 
     Private Sub Session_Start(ByVal sender As Object, ByVal e As EventArgs)
         Dim context As HttpContext = HttpContext.Current
-        If context.Session Is Nothing OrElse Not context.Session.IsNewSession Then Return
+        If context.Session Is Nothing Then Return
         Dim listID As String = context.Request.QueryString("PasswordListID")
-        LoadRow(context, Passwordstate.Common.QueryDataTable("SELECT * FROM [SystemSettings]"))
-        LoadRow(context, Passwordstate.Common.QueryDataTable("SELECT UserID, UserCultureInfo, PasswordVisibility FROM [Users] WHERE UserName = @UserName", "@UserName", ConfigurationManager.AppSettings("SignedInUser")))
+        If context.Session.IsNewSession Then
+            LoadRow(context, Passwordstate.Common.QueryDataTable("SELECT * FROM [SystemSettings]"))
+            LoadRow(context, Passwordstate.Common.QueryDataTable("SELECT UserID, UserCultureInfo, PasswordVisibility FROM [Users] WHERE UserName = @UserName", "@UserName", ConfigurationManager.AppSettings("SignedInUser")))
+        ElseIf listID Is Nothing OrElse context.Request.HttpMethod = "POST" Then
+            Return
+        End If
         LoadRow(context, Passwordstate.Common.QueryDataTable("SELECT * FROM [PasswordLists] WHERE PasswordListID = @PasswordListID OR (@PasswordListID IS NULL AND PasswordListID = (SELECT MIN(PasswordListID) FROM [PasswordLists]))", "@PasswordListID", listID))
     End Sub
 

@@ -15,6 +15,8 @@ Public Class JobTests
         Assert.Contains("Domain Reset Account", page.Options("PrivilegedAccounts"))
         Assert.Equal(Date.Today.AddDays(90), Date.Parse(page.Value("Raddatepicker1"), CultureInfo.GetCultureInfo("en-US")))
         Assert.Contains("pstrength2_l.png", page.Element("PasswordComplianceStrengthImage"))
+        page.Go("/passwords/shared/addpassword.aspx?PasswordListID=3")
+        Assert.Contains("(Tree Path = \Shared\Directory)", page.Html)
     End Sub
 
     <Fact>
