@@ -323,9 +323,9 @@ Inherits System.Web.UI.Page
                     ' When several rows match, each pass overwrites listName, so the alert names
                     ' only the last row's list.
                     listName = dr("TreePath").ToString + "\" + dr("PasswordList").ToString
-                    ' Backslashes are doubled so the tree path separators survive inside the
-                    ' script string that the alert is rendered into.
-                    listName = listName.Replace("\", "\\")
+                    ' The name is encoded so the tree path separators and any quotes survive
+                    ' inside the script string that the alert is rendered into.
+                    listName = System.Web.HttpUtility.JavaScriptStringEncode(listName)
                 Next
             End If
 

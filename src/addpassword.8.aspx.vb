@@ -245,9 +245,9 @@ Partial Class passwords_shared_addpassword
                 For Each dr As DataRow In dt.Rows
                     AccountFound = True
                     AccountFoundText = dr("TreePath").ToString() & "\" & dr("PasswordList").ToString()
-                    ' The path is placed inside a JavaScript alert string, so each backslash is
-                    ' doubled to keep it from being read as an escape character.
-                    AccountFoundText = AccountFoundText.Replace("\", "\\")
+                    ' The path is placed inside a JavaScript alert string, so it is encoded to keep
+                    ' backslashes and quotes from being read as escapes or ends of the string.
+                    AccountFoundText = System.Web.HttpUtility.JavaScriptStringEncode(AccountFoundText)
                 Next
             End If
             dt.Clear()

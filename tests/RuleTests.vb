@@ -56,6 +56,14 @@ Public Class RuleTests
         Dim alerts = Save(ResetPage("1"), "Str0ng!Enough#1", "UserName", "svc_backup", "DomainOrHost", "CORP", "PrivilegedAccounts", "1")
         Assert.Equal("This Active Directory account was found in the Password List '\Shared\Directory\Domain Accounts'. As both of these Password Lists are configured for Password Resets, you cannot have the same Active Directory account existing in more than one Password List.", alerts.Single())
         Assert.Empty(Save(ResetPage("1"), "Str0ng!Enough#1", "UserName", "svc_backup", "DomainOrHost", "LAB", "PrivilegedAccounts", "1"))
+        PageClient.Query("UPDATE [PasswordLists] SET PasswordList = @Name WHERE PasswordListID = 3", "@Name", "Domain ""Admin"" Accounts")
+        Try
+            Dim page = ResetPage("1")
+            page.Click("SaveAddButton2", "Title_Field", "Rule test", "UserName", "svc_backup", "Password", "Str0ng!Enough#1", "ConfirmPassword", "Str0ng!Enough#1", "DomainOrHost", "CORP", "PrivilegedAccounts", "1")
+            Assert.EndsWith("Record exists in the Password Lists - \Shared\Directory\Domain ""Admin"" Accounts", page.Alerts().Single())
+        Finally
+            PageClient.Query("UPDATE [PasswordLists] SET PasswordList = 'Domain Accounts' WHERE PasswordListID = 3")
+        End Try
     End Sub
 
     <Fact>
