@@ -241,11 +241,13 @@ Partial Class passwords_shared_addpassword
                     Scripts.FindItemByText("Reset Oracle Password").Selected = True
                     ValidationScripts.FindItemByText("Validate Password for Oracle Account").Selected = True
                 End If
-                ' VMware ESX uses the Linux scripts and selects the validation script whatever the
-                ' user name.
+                ' VMware ESX uses the Linux scripts and selects the validation script only when the
+                ' user name is not root.
                 If ImageComboBox.SelectedItem.Text = "VMware ESX" Then
                     Scripts.FindItemByText("Reset Linux Password").Selected = True
-                    ValidationScripts.FindItemByText("Validate Password for Linux Account").Selected = True
+                    If UserName.Text.ToLower <> "root" Then
+                        ValidationScripts.FindItemByText("Validate Password for Linux Account").Selected = True
+                    End If
                 End If
                 If ImageComboBox.SelectedItem.Text = "HP iLO" Then
                     Scripts.FindItemByText("Reset HP iLO Password").Selected = True

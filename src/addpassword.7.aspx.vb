@@ -171,9 +171,12 @@ Partial Public Class passwords_shared_addpassword
 
                 If ImageComboBox.SelectedItem.Text = "VMware ESX" Then
                     ' VMware ESX reuses the Linux scripts but is not in the Linux-family list
-                    ' above, so ValidatewithPrivAccount stays disabled for it.
+                    ' above, so ValidatewithPrivAccount stays disabled for it. As for Linux, root
+                    ' gets no validation script.
                     Scripts.FindItemByText("Reset Linux Password").Selected = True
-                    ValidationScripts.FindItemByText("Validate Password for Linux Account").Selected = True
+                    If UserName.Text.ToLower <> "root" Then
+                        ValidationScripts.FindItemByText("Validate Password for Linux Account").Selected = True
+                    End If
                 End If
 
                 If ImageComboBox.SelectedItem.Text = "HP iLO" Then
