@@ -479,7 +479,9 @@ Partial Class passwords_shared_addpassword
             End If
         Next
 
-        PrivilegedAccounts.SelectedValue = "0"
+        If PrivilegedAccounts.FindItemByValue(PrivilegedAccountID) Is Nothing Then
+            PrivilegedAccounts.SelectedValue = "0"
+        End If
 
         ' because I disable the controls, they don't seem to be able to be .DataBind() and .Sort()
         If value > 0 Then

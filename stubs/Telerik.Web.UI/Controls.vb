@@ -226,6 +226,9 @@ Namespace Telerik.Web.UI
         Public Function FindItemByText(text As String) As RadComboBoxItem
             Return Items.FindItemByText(text)
         End Function
+        Public Function FindItemByValue(value As String) As RadComboBoxItem
+            Return Items.FindItemByValue(value)
+        End Function
         Public Sub ClearSelection()
             For Each item In Items
                 item.Selected = False
