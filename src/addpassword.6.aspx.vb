@@ -326,8 +326,8 @@ Partial Class passwords_shared_addpassword
                     ' This step hides the strength and status elements when the password column is
                     ' hidden. The strength block below runs afterwards and sets
                     ' PasswordStrengthDiv and PasswordComplianceStrengthDiv again from the
-                    ' strength column. So with strength turned on, those two divs reappear even
-                    ' though the password is hidden. StrengthStatusDiv, line1 and line2 are not
+                    ' strength column. With strength turned on, those two divs follow the
+                    ' password column's visibility. StrengthStatusDiv, line1 and line2 are not
                     ' touched again and stay hidden.
                     If Password_Settings(0) = False Then
                         PasswordStrengthDiv.Visible = False
@@ -348,8 +348,8 @@ Partial Class passwords_shared_addpassword
                         ' space. The word "Strength" is dropped when strength display is off.
                         StrengthStatus.Text = "Status:&nbsp;"
                     Else
-                        PasswordStrengthDiv.Visible = True
-                        PasswordComplianceStrengthDiv.Visible = True
+                        PasswordStrengthDiv.Visible = Password_Settings(0)
+                        PasswordComplianceStrengthDiv.Visible = Password_Settings(0)
                         ' The strength setting is stored as the text "True".
                         PasswordStrengthVisible.Text = True
                         StrengthStatus.Text = "Strength Status:&nbsp;"
@@ -383,7 +383,7 @@ Partial Class passwords_shared_addpassword
                             ' HtmlEncode makes characters such as < and & in the stored name show
                             ' as literal text in the label.
                             GenericField1Label.Text = Web.HttpUtility.HtmlEncode(GenericField1_Settings(2))
-                            GenericField1_RequiredFieldValidator.ErrorMessage = GenericField1_Settings(2) + " is a required field"
+                            GenericField1_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField1_Settings(2)) + " is a required field"
                         End If
                         ' The outer div and the required setting are applied before the type is
                         ' examined. A field with an unknown type code still shows its outer div
@@ -503,7 +503,7 @@ Partial Class passwords_shared_addpassword
                             GenericField2Label.Text = "Generic Field 2"
                         Else
                             GenericField2Label.Text = Web.HttpUtility.HtmlEncode(GenericField2_Settings(2))
-                            GenericField2_RequiredFieldValidator.ErrorMessage = GenericField2_Settings(2) + " is a required field"
+                            GenericField2_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField2_Settings(2)) + " is a required field"
                         End If
                         GenericField2Div.Visible = True
                         GenericField2_Required.Visible = GenericField2_Settings(1)
@@ -596,7 +596,7 @@ Partial Class passwords_shared_addpassword
                             GenericField3Label.Text = "Generic Field 3"
                         Else
                             GenericField3Label.Text = Web.HttpUtility.HtmlEncode(GenericField3_Settings(2))
-                            GenericField3_RequiredFieldValidator.ErrorMessage = GenericField3_Settings(2) + " is a required field"
+                            GenericField3_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField3_Settings(2)) + " is a required field"
                         End If
                         GenericField3Div.Visible = True
                         GenericField3_Required.Visible = GenericField3_Settings(1)
@@ -689,7 +689,7 @@ Partial Class passwords_shared_addpassword
                             GenericField4Label.Text = "Generic Field 4"
                         Else
                             GenericField4Label.Text = Web.HttpUtility.HtmlEncode(GenericField4_Settings(2))
-                            GenericField4_RequiredFieldValidator.ErrorMessage = GenericField4_Settings(2) + " is a required field"
+                            GenericField4_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField4_Settings(2)) + " is a required field"
                         End If
                         GenericField4Div.Visible = True
                         GenericField4_Required.Visible = GenericField4_Settings(1)
@@ -782,7 +782,7 @@ Partial Class passwords_shared_addpassword
                             GenericField5Label.Text = "Generic Field 5"
                         Else
                             GenericField5Label.Text = Web.HttpUtility.HtmlEncode(GenericField5_Settings(2))
-                            GenericField5_RequiredFieldValidator.ErrorMessage = GenericField5_Settings(2) + " is a required field"
+                            GenericField5_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField5_Settings(2)) + " is a required field"
                         End If
                         GenericField5Div.Visible = True
                         GenericField5_Required.Visible = GenericField5_Settings(1)
@@ -875,7 +875,7 @@ Partial Class passwords_shared_addpassword
                             GenericField6Label.Text = "Generic Field 6"
                         Else
                             GenericField6Label.Text = Web.HttpUtility.HtmlEncode(GenericField6_Settings(2))
-                            GenericField6_RequiredFieldValidator.ErrorMessage = GenericField6_Settings(2) + " is a required field"
+                            GenericField6_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField6_Settings(2)) + " is a required field"
                         End If
                         GenericField6Div.Visible = True
                         GenericField6_Required.Visible = GenericField6_Settings(1)
@@ -968,7 +968,7 @@ Partial Class passwords_shared_addpassword
                             GenericField7Label.Text = "Generic Field 7"
                         Else
                             GenericField7Label.Text = Web.HttpUtility.HtmlEncode(GenericField7_Settings(2))
-                            GenericField7_RequiredFieldValidator.ErrorMessage = GenericField7_Settings(2) + " is a required field"
+                            GenericField7_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField7_Settings(2)) + " is a required field"
                         End If
                         GenericField7Div.Visible = True
                         GenericField7_Required.Visible = GenericField7_Settings(1)
@@ -1061,7 +1061,7 @@ Partial Class passwords_shared_addpassword
                             GenericField8Label.Text = "Generic Field 8"
                         Else
                             GenericField8Label.Text = Web.HttpUtility.HtmlEncode(GenericField8_Settings(2))
-                            GenericField8_RequiredFieldValidator.ErrorMessage = GenericField8_Settings(2) + " is a required field"
+                            GenericField8_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField8_Settings(2)) + " is a required field"
                         End If
                         GenericField8Div.Visible = True
                         GenericField8_Required.Visible = GenericField8_Settings(1)
@@ -1154,7 +1154,7 @@ Partial Class passwords_shared_addpassword
                             GenericField9Label.Text = "Generic Field 9"
                         Else
                             GenericField9Label.Text = Web.HttpUtility.HtmlEncode(GenericField9_Settings(2))
-                            GenericField9_RequiredFieldValidator.ErrorMessage = GenericField9_Settings(2) + " is a required field"
+                            GenericField9_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField9_Settings(2)) + " is a required field"
                         End If
                         GenericField9Div.Visible = True
                         GenericField9_Required.Visible = GenericField9_Settings(1)
@@ -1247,7 +1247,7 @@ Partial Class passwords_shared_addpassword
                             GenericField10Label.Text = "Generic Field 10"
                         Else
                             GenericField10Label.Text = Web.HttpUtility.HtmlEncode(GenericField10_Settings(2))
-                            GenericField10_RequiredFieldValidator.ErrorMessage = GenericField10_Settings(2) + " is a required field"
+                            GenericField10_RequiredFieldValidator.ErrorMessage = Web.HttpUtility.HtmlEncode(GenericField10_Settings(2)) + " is a required field"
                         End If
                         GenericField10Div.Visible = True
                         GenericField10_Required.Visible = GenericField10_Settings(1)
