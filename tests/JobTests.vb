@@ -85,6 +85,8 @@ Public Class JobTests
         Assert.Equal("Reset Linux Password", page.SelectedText("Scripts"))
         Assert.Equal("Validate Password for Linux Account", page.SelectedText("ValidationScripts"))
         Assert.DoesNotContain("disabled", page.Element("ValidatewithPrivAccount"))
+        page.Change("ImageComboBox", "ImageComboBox", "5")
+        Assert.Equal("-- Select Password Reset Script --", page.SelectedText("Scripts"))
         page.Change("ImageComboBox", "ImageComboBox", "1")
         Assert.Contains(">Domain<", page.Html)
         Assert.Contains("disabled", page.Element("Scripts"))
