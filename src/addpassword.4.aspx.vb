@@ -437,7 +437,7 @@ Partial Class passwords_shared_addpassword
             End If
 
             ' Moves to the next row.
-            Math.Max(System.Threading.Interlocked.Increment(i), i - 1)
+            i += 1
         End While
     End Sub
 
