@@ -231,7 +231,7 @@ Partial Class passwords_shared_addpassword
 
             ' Only the first entry is used, and only when the reset panel is shown and holds at
             ' least one entry. Otherwise "0" is passed as the locked value.
-            If PasswordResetDiv.Visible = True AndAlso DomainOrHost.Entries.Count <> CType("0", Double) Then
+            If PasswordResetDiv.Visible = True AndAlso DomainOrHost.Entries.Count <> 0 Then
                 Locked = DomainOrHost.Entries(0).Value
             End If
 
@@ -326,7 +326,7 @@ Partial Class passwords_shared_addpassword
                     ' account type stores the entry as a user ID.
                     Dim LockedByUserID As String = "0"
                     Dim LockedByADGroupID As String = "0"
-                    If PasswordResetDiv.Visible = True AndAlso DomainOrHost.Entries.Count <> CType("0", Double) Then
+                    If PasswordResetDiv.Visible = True AndAlso DomainOrHost.Entries.Count <> 0 Then
                         If ImageComboBox.SelectedItem.Text = "Active Directory" Then
                             LockedByADGroupID = DomainOrHost.Entries(0).Value.ToString()
                         Else
@@ -385,7 +385,7 @@ Partial Class passwords_shared_addpassword
 
                 Dim LockedByUserID As String = "0"
                 Dim LockedByADGroupID As String = "0"
-                If PasswordResetDiv.Visible = True AndAlso DomainOrHost.Entries.Count <> CType("0", Double) Then
+                If PasswordResetDiv.Visible = True AndAlso DomainOrHost.Entries.Count <> 0 Then
                     If ImageComboBox.SelectedItem.Text = "Active Directory" Then
                         LockedByADGroupID = DomainOrHost.Entries(0).Value.ToString()
                     Else
