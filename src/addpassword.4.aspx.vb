@@ -264,10 +264,10 @@ Partial Class passwords_shared_addpassword
                 StrengthStatusDiv.Visible = False
                 PasswordIconsDiv.Visible = False
 
-                CType(RadTabStrip1.FindTabByText("Security"), ControlItem).Visible = False
-                CType(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Visible = False
-                CType(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Visible = False
-                CType(RadTabStrip1.FindTabByText("Browser Form Fields"), ControlItem).Visible = False
+                RadTabStrip1.FindTabByText("Security").Visible = False
+                RadTabStrip1.FindTabByText("Reset Options").Visible = False
+                RadTabStrip1.FindTabByText("Heartbeat Options").Visible = False
+                RadTabStrip1.FindTabByText("Browser Form Fields").Visible = False
 
                 RegularExpressionValidator1.Enabled = False
             End If
@@ -277,8 +277,8 @@ Partial Class passwords_shared_addpassword
             If Session("PasswordListEnabledForReset") = True Then
                 PasswordResetDiv.Visible = True
                 DomainHostDiv.Visible = True
-                CType(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Visible = True
-                CType(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Visible = True
+                RadTabStrip1.FindTabByText("Reset Options").Visible = True
+                RadTabStrip1.FindTabByText("Heartbeat Options").Visible = True
 
                 If Session("CheckManagedSettings") = "True" Then
                     PasswordResetEnabled.Checked = True
@@ -292,8 +292,8 @@ Partial Class passwords_shared_addpassword
             Else
                 PasswordResetDiv.Visible = False
                 DomainHostDiv.Visible = False
-                CType(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Visible = False
-                CType(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Visible = False
+                RadTabStrip1.FindTabByText("Reset Options").Visible = False
+                RadTabStrip1.FindTabByText("Heartbeat Options").Visible = False
 
                 PasswordResetEnabled.Checked = False
                 HeartbeatEnabled.Checked = False

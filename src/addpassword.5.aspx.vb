@@ -17,15 +17,15 @@ Partial Class passwords_shared_addpassword
 
         If Session("PasswordListEnabledForReset") = True Then
             PasswordResetEnabled.Enabled = True
-            DirectCast(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Visible = True
-            DirectCast(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Visible = True
+            RadTabStrip1.FindTabByText("Reset Options").Visible = True
+            RadTabStrip1.FindTabByText("Heartbeat Options").Visible = True
             PrivilegedAccounts.Enabled = True
             ValidationScripts.Enabled = True
         Else
             PasswordResetDiv.Visible = False
             DomainHostDiv.Visible = False
-            DirectCast(RadTabStrip1.FindTabByText("Reset Options"), ControlItem).Visible = False
-            DirectCast(RadTabStrip1.FindTabByText("Heartbeat Options"), ControlItem).Visible = False
+            RadTabStrip1.FindTabByText("Reset Options").Visible = False
+            RadTabStrip1.FindTabByText("Heartbeat Options").Visible = False
             PrivilegedAccounts.Enabled = False
             RegularExpressionValidator1.Enabled = False
         End If

@@ -76,7 +76,7 @@ Namespace Telerik.Web.UI
         Public Property Skin As String
     End Class
 
-    ''' <summary>Base of tabs and combo items; the page casts to it to hide a tab.</summary>
+    ''' <summary>Base of tabs and combo items; the page holds a tab as one to hide it.</summary>
     Public Class ControlItem
         Inherits Control
         Public Property Text As String = ""
