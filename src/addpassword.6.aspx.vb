@@ -302,9 +302,9 @@ Partial Class passwords_shared_addpassword
                         ' The tab is found by its text, so the tab in markup must carry exactly
                         ' this text. If no tab is found, the result is Nothing and the next line
                         ' throws into the Catch.
-                        Dim objLicenseItem As ControlItem = RadTabStrip1.FindTabByText("Browser Form Fields")
+                        Dim objBrowserFormFieldsItem As ControlItem = RadTabStrip1.FindTabByText("Browser Form Fields")
                         ' This method only ever makes this tab visible; it never hides it.
-                        objLicenseItem.Visible = True
+                        objBrowserFormFieldsItem.Visible = True
                     End If
 
                     ' Password 
