@@ -440,7 +440,6 @@ Partial Class passwords_shared_addpassword
                                 ' to whatever the combo box already holds; they do not replace it.
                                 Dim pairs() As String = GenericField1_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField1Select.Items.Add(rcbi)
                                 Next
@@ -542,7 +541,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField2DateDiv.Visible = False
                                 Dim pairs() As String = GenericField2_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField2Select.Items.Add(rcbi)
                                 Next
@@ -635,7 +633,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField3DateDiv.Visible = False
                                 Dim pairs() As String = GenericField3_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField3Select.Items.Add(rcbi)
                                 Next
@@ -728,7 +725,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField4DateDiv.Visible = False
                                 Dim pairs() As String = GenericField4_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField4Select.Items.Add(rcbi)
                                 Next
@@ -821,7 +817,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField5DateDiv.Visible = False
                                 Dim pairs() As String = GenericField5_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField5Select.Items.Add(rcbi)
                                 Next
@@ -914,7 +909,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField6DateDiv.Visible = False
                                 Dim pairs() As String = GenericField6_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField6Select.Items.Add(rcbi)
                                 Next
@@ -1007,7 +1001,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField7DateDiv.Visible = False
                                 Dim pairs() As String = GenericField7_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField7Select.Items.Add(rcbi)
                                 Next
@@ -1100,7 +1093,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField8DateDiv.Visible = False
                                 Dim pairs() As String = GenericField8_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField8Select.Items.Add(rcbi)
                                 Next
@@ -1193,7 +1185,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField9DateDiv.Visible = False
                                 Dim pairs() As String = GenericField9_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField9Select.Items.Add(rcbi)
                                 Next
@@ -1286,7 +1277,6 @@ Partial Class passwords_shared_addpassword
                                 GenericField10DateDiv.Visible = False
                                 Dim pairs() As String = GenericField10_Settings(6).Split(",")
                                 For x As Integer = 0 To pairs.Count - 1 Step +1
-                                    Dim rcbiOverrider As New RadComboBoxItem()
                                     Dim rcbi As New RadComboBoxItem(pairs(x).ToString, pairs(x).ToString)
                                     GenericField10Select.Items.Add(rcbi)
                                 Next
