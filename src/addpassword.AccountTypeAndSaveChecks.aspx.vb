@@ -84,8 +84,8 @@ Partial Public Class passwords_shared_addpassword
         ' Scripts are preselected only when both the account type and reset sections are shown.
         If AccountTypeDiv.Visible And PasswordResetDiv.Visible Then
             If Not ImageComboBox.SelectedValue = "" Then
-                ResetScriptSelection(Scripts)
-                ResetScriptSelection(ValidationScripts)
+                Scripts.SelectedValue = "0"
+                ValidationScripts.SelectedValue = "0"
 
                 If ImageComboBox.SelectedItem.Text = "Active Directory" Then
                     ' Script entries are looked up by exact display text, so the wording here must
@@ -243,14 +243,6 @@ Partial Public Class passwords_shared_addpassword
             SavePasswordAddAnother()
             ' The timer is turned off only after an add-another save passes the checks.
             Timer1.Enabled = False
-        End If
-    End Sub
-
-    Private Sub ResetScriptSelection(Combo As RadComboBox)
-        Combo.ClearSelection()
-        Dim NoScriptItem As RadComboBoxItem = Combo.FindItemByValue("0")
-        If NoScriptItem IsNot Nothing Then
-            NoScriptItem.Selected = True
         End If
     End Sub
 
